@@ -905,6 +905,7 @@ Public Class Form1
         rbUnitsEnglish.Checked = True
         SetUnitsToEnglish()
         rbTypeAirConditioners.Checked = True
+        EnableMaximums()
 
         txtWidth.Text = ""
         txtHeight.Text = ""

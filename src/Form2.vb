@@ -114,7 +114,7 @@ Public Class Form2
             If Form1.rbPaintGray.Checked = True Then strPaintColor = "gray"
             If Form1.rbPaintWhite.Checked = True Then strPaintColor = "white"
             blnInsulation = Form1.rbInsulationYes.Checked
-            If blnInsulation = True Then : dblRValue = Convert.ToDouble(Form1.txtInsulationRValue.Text) : dblInsulationThickness = Convert.ToDouble(Form1.txtInsulationThickness.Text)
+            If blnInsulation = True Then : dblRValue = Convert.ToDouble(Form1.txtInsulationRValue.Text) : dblInsulationThickness = Form1.ConvertInchesToMeters(Convert.ToDouble(Form1.txtInsulationThickness.Text))
             End If
         Catch
         End Try

@@ -1110,13 +1110,13 @@ Public Class Form1
             dgRecommendedUnits.DataSource = New DataTable()
 
             dgRecommendedUnits.AutoGenerateColumns = False
-            dgRecommendedUnits.DataSource = dtRecommendedUnits
             ' These property names must match the columns renamed in GetRecommendedUnits.
             dgRecommendedUnits.Columns("colModel").DataPropertyName = "ModelNumber"
             dgRecommendedUnits.Columns("colRating").DataPropertyName = "Rating"
             dgRecommendedUnits.Columns("colVoltage").DataPropertyName = "Voltage"
             dgRecommendedUnits.Columns("colDepth").DataPropertyName = "Depth"
             dgRecommendedUnits.Columns("colUrl").DataPropertyName = "Url"
+            dgRecommendedUnits.DataSource = dtRecommendedUnits
         Else
             HideRecommendedUnits()
         End If
@@ -1141,7 +1141,7 @@ Public Class Form1
         Me.Cursor = Cursors.WaitCursor
         Dim dtUnits As New DataTable
 
-        Using myReader = New System.Xml.XmlTextReader("http://www.coolvent.example/calculator/RecommendedUnits.ashx?intemp=" & dblInternalTemp.ToString() & "&ambtemp=" & dblAmbientTemp.ToString() & "&capacity=" & intRequiredCapacity.ToString())
+        Using myReader = New System.Xml.XmlTextReader(My.Settings.RecommendedUnitsAddress & "/calculator/RecommendedUnits.ashx?intemp=" & dblInternalTemp.ToString() & "&ambtemp=" & dblAmbientTemp.ToString() & "&capacity=" & intRequiredCapacity.ToString())
             ' A response that carries a DTD causes an exception, which the catch below turns into
             ' an empty result.
             myReader.DtdProcessing = System.Xml.DtdProcessing.Prohibit

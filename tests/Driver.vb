@@ -4,8 +4,23 @@
 ' typed into its fields and buttons clicked, with modal windows handled from a timer.
 Friend Module Driver
 
+    ' The stand-in recommended-units service (stubs/) on a free local port, with the program's
+    ' setting pointed at it, so that no air-conditioner result asks the maker's server.
+    ReadOnly ServiceAddress As String = StartService()
+
+    Private Function StartService() As String
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim address = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        RecommendedUnits.RecommendedUnitsService.Start(address & "/")
+        BTUH_Calculator.My.Settings("RecommendedUnitsAddress") = address
+        Return address
+    End Function
+
     ' A new default instance of the main window, shown as the program shows it.
     Function NewMainWindow() As Form1
+        Assert.NotNull(ServiceAddress)
         BTUH_Calculator.My.Forms.Form1 = Nothing
         Dim main = BTUH_Calculator.My.Forms.Form1
         main.Show()

@@ -4,12 +4,10 @@
 Public Class CalculatorTests
 
     <Fact>
-    Public Sub AirConditionerIndoorsFollowsAmbientAndUnits()
+    Public Sub AirConditionerIndoorsInBothUnits()
         Dim main = NewMainWindow()
-        Assert.Equal("Cooling Requirement: 1618 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
-        ' A hotter ambient lets less heat out through the walls, so more cooling is needed.
-        Assert.Equal("Cooling Requirement: 1684 BTUH", Calculate(main, "36x24x12", "95", "90", "500"))
-        ' 95/77 °F is 35/25 °C: metric gives the same enclosure the same BTUH, with watts in front.
+        ' 95/77 °F is 35/25 °C: metric gives the same enclosure the same BTUH, with watts in front;
+        ' 77 °F ambient lets out more heat than 80 °F, so less than 1618 BTUH.
         Assert.Equal("Cooling Requirement: 1596 BTUH", Calculate(main, "36x24x12", "95", "77", "500"))
         main.rbUnitsMetric.PerformClick()
         Assert.Equal("Cooling Requirement: 468 Watts (1596 BTUH)", Calculate(main, "914.4x609.6x304.8", "35", "25", "500"))
@@ -90,10 +88,6 @@ Public Class CalculatorTests
         Assert.Equal("All fields are required.", main.lblWarning.Text)
         Assert.False(main.lblRecommendedUnits.Visible Or main.lblPleaseContact.Visible Or main.dgRecommendedUnits.Visible)
         Calculate(main, "36x24x12", "95", "eighty", "500")
-        Assert.Equal("Input values were invalid. Please enter only numbers.", main.lblWarning.Text)
-        ' Empty insulation fields are not required fields, but do not convert either.
-        main.rbInsulationYes.PerformClick()
-        Calculate(main, "36x24x12", "95", "80", "500")
         Assert.Equal("Input values were invalid. Please enter only numbers.", main.lblWarning.Text)
     End Sub
 

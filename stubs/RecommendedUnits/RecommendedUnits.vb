@@ -13,15 +13,14 @@ Public Module RecommendedUnitsService
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
-    ' Starts answering on strPrefix from a background thread; Stop on the listener ends it.
-    Public Function Start(ByVal strPrefix As String) As Net.HttpListener
+    ' Starts answering on strPrefix from a background thread.
+    Public Sub Start(ByVal strPrefix As String)
         Dim listener As New Net.HttpListener()
         listener.Prefixes.Add(strPrefix)
         listener.Start()
         Dim worker As New Threading.Thread(Sub() Serve(listener)) With {.IsBackground = True}
         worker.Start()
-        Return listener
-    End Function
+    End Sub
 
     Private Sub Serve(ByVal listener As Net.HttpListener)
         Do While listener.IsListening

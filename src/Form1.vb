@@ -142,6 +142,12 @@ Public Class Form1
                     If txtMinIntTemp.Text <> "" Then dblMinIntTemp = ConvertCelsiusToKelvin(CType(txtMinIntTemp.Text, Double))
                     If txtMinExtTemp.Text <> "" Then dblMinExtTemp = ConvertCelsiusToKelvin(CType(txtMinExtTemp.Text, Double))
                 End If
+                ' With a zero or negative size the convection loops get no finite coefficients
+                ' and never converge.
+                If dblHeight <= 0 Or dblWidth <= 0 Or dblDepth <= 0 Then
+                    blnError = True
+                    strErrorMessage = "Invalid Input: Height, Width and Depth must be greater than zero"
+                End If
 
                 ' The conversion is linear, so this equals 1.8 × dblDeltaT. For example, 25 °C
                 ' ambient and 35 °C inside give −10 K and −18 °F. Both are negative whenever the
@@ -469,7 +475,7 @@ Public Class Form1
     End Function
 
     Public Function GetFilterFanCapacity(ByVal dblCFMRequired As Double) As String
-        If dblCFMRequired < 0D Then
+        If dblCFMRequired <= 0D Then
             Return "No cooling is needed"
         End If
 
@@ -553,7 +559,7 @@ Public Class Form1
             ' The roof radiates to a sky 6 K below ambient.
             T_sky = dblMaxExtTemp - 6
         Else
-            T_sky = cos(45) * (dblMaxExtTemp - 6) + (1 - cos(45)) * (dblMaxExtTemp)
+            T_sky = cos(45 * PI / 180) * (dblMaxExtTemp - 6) + (1 - cos(45 * PI / 180)) * (dblMaxExtTemp)
         End If
 
         ' Tw will be used to iterate through all necessary methods to find the inside and outside wall temps
@@ -873,7 +879,7 @@ Public Class Form1
 
     Public Function ConvertKelvinToFahrenheit(ByVal dblDegreesK As Double) As Double
         'Returns a value in °F
-        Return 1.8D * (dblDegreesK - 273D) + 32D
+        Return 1.8D * (dblDegreesK - 273.15) + 32D
     End Function
 
     Public Function ConvertCelsiusToKelvin(ByVal dblDegreesC As Double) As Double

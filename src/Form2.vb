@@ -117,7 +117,15 @@ Public Class Form2
             If blnInsulation = True Then : dblRValue = Convert.ToDouble(Form1.txtInsulationRValue.Text) : dblInsulationThickness = Form1.ConvertInchesToMeters(Convert.ToDouble(Form1.txtInsulationThickness.Text))
             End If
         Catch
+            MessageBox.Show("Input values were invalid. Please enter only numbers.", "Alert", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
+        ' A zero or negative height or width gives no finite coefficient, so the loop in
+        ' CalculateConvectiveHeatTransfer would never converge.
+        If dblHeight <= 0 Or dblWidth <= 0 Then
+            MessageBox.Show("Height and width greater than zero are required to calculate heat load.", "Alert", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         dblArea_Total = Form1.GetTotalArea(dblHeight, dblWidth, dblDepth)
         dblMaterialThickness = Form1.GetMaterialThickness(strMaterial)
         dblMaterialConductivity = Form1.GetMaterialConductivity(strMaterial)

@@ -20,13 +20,13 @@ Public Class CalculatorTests
         Dim main = NewMainWindow()
         ' Sunlight adds more than shade, and wind carries part of it away: 1618 BTUH indoors.
         main.rbLocationOutsideSunlight.PerformClick()
-        Assert.Equal("Cooling Requirement: 2044 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
+        Assert.Equal("Cooling Requirement: 2038 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
         main.rbAirFlowBreezy.PerformClick()
-        Assert.Equal("Cooling Requirement: 1911 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
+        Assert.Equal("Cooling Requirement: 1907 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
         main.rbAirFlowWindy.PerformClick()
-        Assert.Equal("Cooling Requirement: 1844 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
+        Assert.Equal("Cooling Requirement: 1840 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
         main.rbLocationOutsideShade.PerformClick()
-        Assert.Equal("Cooling Requirement: 1799 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
+        Assert.Equal("Cooling Requirement: 1793 BTUH", Calculate(main, "36x24x12", "95", "80", "500"))
     End Sub
 
     <Fact>
@@ -89,6 +89,9 @@ Public Class CalculatorTests
         Assert.False(main.lblRecommendedUnits.Visible Or main.lblPleaseContact.Visible Or main.dgRecommendedUnits.Visible)
         Calculate(main, "36x24x12", "95", "eighty", "500")
         Assert.Equal("Input values were invalid. Please enter only numbers.", main.lblWarning.Text)
+        ' A zero width would leave the convection loop turning for ever.
+        Calculate(main, "36x0x12", "95", "80", "500")
+        Assert.Equal("Invalid Input: Height, Width and Depth must be greater than zero", main.lblWarning.Text)
     End Sub
 
     <Fact>
@@ -149,14 +152,18 @@ Public Class CalculatorTests
         main.txtHeight.Text = "36" : main.txtWidth.Text = "24" : main.txtDepth.Text = "12"
         main.rbInsulationYes.PerformClick()
         main.txtInsulationRValue.Text = "4" : main.txtInsulationThickness.Text = "1"
-        Dim measure = Sub(outside As String, inside As String)
+        ' Types the measured temperatures into the dialog and returns the alert it shows, if any.
+        Dim measure = Function(outside As String, inside As String)
+                          Dim alert As String = Nothing
                           WhileModal(Sub() main.btnOpenCalculator.PerformClick(),
                                      Sub(dialog)
                                          Dim heatLoad = CType(dialog, Form2)
                                          heatLoad.txtActExtTemp.Text = outside : heatLoad.txtActIntTemp.Text = inside
-                                         heatLoad.btnCalculate.PerformClick()
+                                         alert = MessageOf(Sub() heatLoad.btnCalculate.PerformClick())
+                                         heatLoad.Close()
                                      End Sub)
-                      End Sub
+                          Return alert
+                      End Function
         ' 1 inch of R-4 (U about 1.4, about 0.8 W/m2.K with the air films) over 1.86 m2 and a
         ' 30 °F (16.7 K) rise: about 25 W.
         measure("70", "100")
@@ -171,13 +178,14 @@ Public Class CalculatorTests
         measure("68", "104")
         Assert.Equal(metric, main.txtHeatLoad.Text)
 
-        Dim alert As String = Nothing
-        WhileModal(Sub() main.btnOpenCalculator.PerformClick(),
-                   Sub(dialog)
-                       alert = MessageOf(Sub() CType(dialog, Form2).btnCalculate.PerformClick())
-                       dialog.Close()
-                   End Sub)
-        Assert.Equal("Numeric values for actual external temperature and actual internal temperature are required to calculate heat load.", alert)
+        Assert.Equal("Numeric values for actual external temperature and actual internal temperature are required to calculate heat load.", measure("", ""))
+        ' The main window lets "(4)" through as numeric, but the dialog cannot read it; a zero
+        ' width would leave the dialog's loop turning for ever. Neither writes a load.
+        main.txtInsulationRValue.Text = "(4)"
+        Assert.Equal("Input values were invalid. Please enter only numbers.", measure("68", "104"))
+        main.txtInsulationRValue.Text = "4" : main.txtWidth.Text = "0"
+        Assert.Equal("Height and width greater than zero are required to calculate heat load.", measure("68", "104"))
+        Assert.Equal(metric, main.txtHeatLoad.Text)
     End Sub
 
     <Fact>

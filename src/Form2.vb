@@ -40,34 +40,34 @@ Public Class Form2
     End Function
     Private Function CalculateForcedConvectionHTC(ByVal dblReynoldsNumber As Double, ByVal dblWidth As Double) As Double
         Dim dblNusseltNum As Double
-        ' Reynolds 500000 is the switch between the two correlations. 0.71 ^ (1/3), about 0.892,
-        ' is the Prandtl factor, and 0.026 is the air conductivity. For example, Re = 10000 and
-        ' width 0.5 give a Nusselt number of about 59.2 and a coefficient of about 3.08.
+        ' Reynolds 500000 is the switch between the two correlations. Pr ^ (1/3), about 0.892, is
+        ' the Prandtl factor. For example, Re = 10000 and width 0.5 give a Nusselt number of about
+        ' 59.2 and a coefficient of about 3.08.
         If dblReynoldsNumber < 500000 Then
-            dblNusseltNum = ((0.664 * dblReynoldsNumber ^ 0.5) * (0.71 ^ (1 / 3)))
+            dblNusseltNum = ((0.664 * dblReynoldsNumber ^ 0.5) * (Form1.Pr ^ (1 / 3)))
         Else
-            dblNusseltNum = (((0.037 * dblReynoldsNumber ^ 0.8) - 871) * (0.71 ^ (1 / 3)))
+            dblNusseltNum = (((0.037 * dblReynoldsNumber ^ 0.8) - 871) * (Form1.Pr ^ (1 / 3)))
         End If
-        CalculateForcedConvectionHTC = (dblNusseltNum * 0.026) / dblWidth
+        CalculateForcedConvectionHTC = (dblNusseltNum * Form1.AirConductivity) / dblWidth
     End Function
     Private Function CalculateNaturalConvectionHTC(ByVal dblAirTemp As Double, ByVal dblOuterWallTemp As Double, ByVal dblDensity As Double, ByVal dblHeight As Double) As Double
-        Dim dblFilmTemp, dblTempDiff, dblClaperonModulus, dblGrashofNum, dblRayleighNum, dblNusseltNum As Double
+        Dim dblBetaTerm, dblGrTerm, dblRaTerm, dblRayleighNum, dblNum, dblNusseltNum As Double
         ' This holds the reciprocal of the mean of air and wall temperature, in kelvin. For
         ' example, 300 and 320 give 1/310, about 0.003226.
-        dblFilmTemp = 1 / ((dblAirTemp + dblOuterWallTemp) / 2)
+        dblBetaTerm = 1 / ((dblAirTemp + dblOuterWallTemp) / 2)
         ' Abs gives the same result whether the wall is warmer or cooler than the air. The height
         ' enters cubed.
-        dblTempDiff = Math.Abs(dblAirTemp - dblOuterWallTemp) * dblHeight ^ 3
-        ' 1.82E-05 divided by density gives kinematic viscosity, so this holds 0.71 over its
-        ' square, and the next line's product is the Grashof number times 0.71.
-        dblClaperonModulus = 0.71 / (1.82E-05 / dblDensity) ^ 2
-        dblGrashofNum = 9.81 * dblFilmTemp * dblTempDiff * dblClaperonModulus
-        dblRayleighNum = 0.387 * dblGrashofNum ^ (1 / 6)
-        Dim dblSmallNu As Double
+        dblGrTerm = Math.Abs(dblAirTemp - dblOuterWallTemp) * dblHeight ^ 3
+        ' mu divided by density gives kinematic viscosity, so this holds Pr over its square, and
+        ' the next line's product is the Rayleigh number.
+        dblRaTerm = Form1.Pr / (Form1.mu / dblDensity) ^ 2
+        dblRayleighNum = 9.81 * dblBetaTerm * dblGrTerm * dblRaTerm
+        dblNum = 0.387 * dblRayleighNum ^ (1 / 6)
+        Dim dblDen As Double
         ' This depends on no input and is about 1.193.
-        dblSmallNu = (1 + (0.492 / 0.71) ^ (9 / 16)) ^ (8 / 27)
-        dblNusseltNum = (0.825 + dblRayleighNum / dblSmallNu) ^ 2
-        CalculateNaturalConvectionHTC = dblNusseltNum * 0.026 / dblHeight
+        dblDen = (1 + (0.492 / Form1.Pr) ^ (9 / 16)) ^ (8 / 27)
+        dblNusseltNum = (0.825 + dblNum / dblDen) ^ 2
+        CalculateNaturalConvectionHTC = dblNusseltNum * Form1.AirConductivity / dblHeight
     End Function
     Private Function CalculateInnerWallTemp(ByVal dblInnerHTC As Double, ByVal dblUValue As Double, ByVal dblOuterWallTemp As Double, ByVal dblInternalTemp As Double) As Double
         ' This is a weighted mean with r = U / h: (r * outer wall + internal) / (1 + r). For

@@ -20,7 +20,6 @@ Public Class Form2
     Function CalculateConvectiveHeatTransfer() As Double
         Dim dblInnerHeatTransferCoeff As Double, dblOuterHeatTransferCoeff As Double, dblInnerWallTemp As Double, dblOuterWallTemp As Double
         Dim dblLastOuterWallTemp As Double = 0
-        Dim dblForcedConvectionHTC As Double = 0, dblNaturalConvectionHTC As Double = 0
         ' This is the starting guess in kelvin. The last value starts at 0, so the loop body
         ' always runs at least once.
         dblOuterWallTemp = 320
@@ -114,7 +113,9 @@ Public Class Form2
             If Form1.rbPaintGray.Checked = True Then strPaintColor = "gray"
             If Form1.rbPaintWhite.Checked = True Then strPaintColor = "white"
             blnInsulation = Form1.rbInsulationYes.Checked
-            If blnInsulation = True Then : dblRValue = Convert.ToDouble(Form1.txtInsulationRValue.Text) : dblInsulationThickness = Form1.ConvertInchesToMeters(Convert.ToDouble(Form1.txtInsulationThickness.Text))
+            If blnInsulation = True Then
+                dblRValue = Convert.ToDouble(Form1.txtInsulationRValue.Text)
+                dblInsulationThickness = Form1.ConvertInchesToMeters(Convert.ToDouble(Form1.txtInsulationThickness.Text))
             End If
         Catch
             MessageBox.Show("Input values were invalid. Please enter only numbers.", "Alert", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -136,7 +137,7 @@ Public Class Form2
         dblReynolds_External = Form1.CalculateReynoldsNumber(dblAirDensity_External, dblOuterAirVelocity, dblWidth)
         ' Ceiling rounds up, so 41.2 becomes 42.
         dblHeatLoad = Math.Ceiling(Me.CalculateConvectiveHeatTransfer)
-        Form1.txtHeatLoad.Text = Math.Ceiling(dblHeatLoad)
+        Form1.txtHeatLoad.Text = dblHeatLoad
         Me.Close()
     End Sub
 End Class

@@ -352,22 +352,22 @@ Public Class Form1
         dblReynoldsMinExtTemp = CalculateReynoldsNumber(dblDensityMinExtTemp, dblAmbientAirVelocity, dblWidth)
         dblReynoldsMaxExtTemp = CalculateReynoldsNumber(dblDensityMaxExtTemp, dblAmbientAirVelocity, dblWidth)
 
-        Dim air_velocity_in1 As Double      '(m3/s)
+        Dim dblAirFlow As Double      '(m3/s)
         Dim dblCoolingRequirement As Double '(W)
         ' The starting flow of 0.141 differs from this 0 by more than 0.01, so the loop body
         ' always runs at least once.
-        Dim air_velocity_prev As Double = 0
+        Dim dblPreviousAirFlow As Double = 0
 
-        air_velocity_in1 = 0.141     'fan is blowing 0.141 m3/s
+        dblAirFlow = 0.141     'fan is blowing 0.141 m3/s
 
         dblCoolingRequirement = 0
 
         'This loop repeats until the air flow changes by less than 0.01
-        Do Until Abs(air_velocity_prev - air_velocity_in1) < 0.01
+        Do Until Abs(dblPreviousAirFlow - dblAirFlow) < 0.01
 
-            air_velocity_prev = air_velocity_in1
-            'determine inside air velocity - air_velocity_in1 (m3/s) / area of unit (this value is in m2 not in3)
-            dblInnerAirVelocity = air_velocity_in1 / (dblHeight * dblDepth)
+            dblPreviousAirFlow = dblAirFlow
+            'determine inside air velocity - dblAirFlow (m3/s) / area of unit (this value is in m2 not in3)
+            dblInnerAirVelocity = dblAirFlow / (dblHeight * dblDepth)
 
             'Need to calculate Reynold's number in order to get the net heat flux required to cool down the enclosure
             dblReynoldsMinIntTemp = CalculateReynoldsNumber(dblDensityMinIntTemp, dblInnerAirVelocity, dblWidth)
@@ -380,16 +380,16 @@ Public Class Form1
             ' with a mean density of 1.17 kg/m3 and a 10 K rise gives 500 / (1.17 × 1007 × 10) ≈
             ' 0.0424 m3/s, or about 90 CFM after the final conversion.
             If dblCoolingRequirement <= 0D Then
-                air_velocity_in1 = 0D
+                dblAirFlow = 0D
                 Exit Do
             End If
 
             'relate watts to air flow
-            air_velocity_in1 = dblCoolingRequirement / ((dblDensityMaxExtTemp + dblDensityMaxIntTemp) / 2 * Cp * (dblMaxIntTemp - dblMaxExtTemp))
+            dblAirFlow = dblCoolingRequirement / ((dblDensityMaxExtTemp + dblDensityMaxIntTemp) / 2 * Cp * (dblMaxIntTemp - dblMaxExtTemp))
         Loop
 
         'convert m3/s to CFM
-        Return air_velocity_in1 / 0.00047
+        Return dblAirFlow / 0.00047
     End Function
 
     Private Function GetHeatingRequirement() As Double

@@ -449,7 +449,7 @@ Public Class Form1
             ' 1000 W gives 3415.18, which displays as 3416 BTUH. Metric adds the watts in front.
             GetACCoolingRequirement = Math.Ceiling(dblBTUH) & " BTUH"
             If strUnits = "metric" Then
-                GetACCoolingRequirement = "" & Math.Ceiling(dblWattsRequired) & " Watts (" & Math.Ceiling(dblBTUH) & " BTUH)"
+                GetACCoolingRequirement = Math.Ceiling(dblWattsRequired) & " Watts (" & Math.Ceiling(dblBTUH) & " BTUH)"
             End If
         End If
     End Function
@@ -559,7 +559,7 @@ Public Class Form1
             ' The roof radiates to a sky 6 K below ambient.
             T_sky = dblMaxExtTemp - 6
         Else
-            T_sky = cos(45 * PI / 180) * (dblMaxExtTemp - 6) + (1 - cos(45 * PI / 180)) * (dblMaxExtTemp)
+            T_sky = Cos(45 * PI / 180) * (dblMaxExtTemp - 6) + (1 - Cos(45 * PI / 180)) * (dblMaxExtTemp)
         End If
 
         ' Tw will be used to iterate through all necessary methods to find the inside and outside wall temps
@@ -807,7 +807,6 @@ Public Class Form1
     Public Function CalculateUValue(ByVal dblMaterialThickness As Double, ByVal dblMaterialConductivity As Double, ByVal blnInsulation As Boolean, ByVal dblRValue As Double, ByVal dblInsulationThickness As Double) As Double
         Dim dblInsulationConductivity As Double = 0     '(W/m.K)
         Dim dblSum As Double = 0                        '(m2.K/W)
-        Dim dblUValue As Double = 0                     '(W/m2.K)
         ' Wall and insulation resistances are in series, while the air-film resistances are
         ' handled separately through the HTCs. For example, bare steel gives 0.00266 / 50 =
         ' 5.32e-5, so U ≈ 18800 W/m2.K. Adding 1 inch of R-4 insulation brings U to about 1.42.
@@ -819,8 +818,7 @@ Public Class Form1
             dblInsulationConductivity = 1 / (dblRValue * 0.176 * 39.37)             'per in thickness
             dblSum = dblSum + (dblInsulationThickness / dblInsulationConductivity)
         End If
-        dblUValue = 1 / dblSum
-        Return dblUValue
+        Return 1 / dblSum                               '(W/m2.K)
     End Function
 
     'Use this function to find the ambient air velocity in the new Reynold's equation
@@ -846,8 +844,7 @@ Public Class Form1
 
         ' For example, density 1.186, velocity 1.0 m/s and width 0.6 m give 1.186 × 1.0 × 0.6 /
         ' 0.0000182 ≈ 39100, which is in the laminar branch of CalculateForcedConvectionHTC.
-        Dim dblReynoldsNumber As Double = dblRho * dblAirVelocity * dblWidth / mu
-        Return dblReynoldsNumber
+        Return dblRho * dblAirVelocity * dblWidth / mu
 
     End Function
 
